@@ -1,0 +1,4 @@
+Partial Class error_fieldlengtherror
+    Inherits System.Web.UI.Page
+
+End Class
